@@ -129,6 +129,13 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
+    Public Sub ContactLinkOpensAddressWithStubsOnPath()
+        Dim stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
+        Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        Find("StatusStripAbout").Items("TSStLblContactInc").PerformClick()
+    End Sub
+
+    <Fact>
     Public Sub ExitButtonClosesForm()
         Find("ExitBtn").PerformClick()
         Assert.True(Main.IsDisposed)
