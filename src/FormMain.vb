@@ -90,11 +90,11 @@ Public Class FormMain
     Private Function RGBtoBGR(ByVal RGB As String) As String
 
         If RGB.Length <> 7 Then Return ""
-        Dim R As String = Strings.Right(RGB, 2)
+        Dim B As String = Strings.Right(RGB, 2)
         Dim G As String = Strings.Left(Strings.Right(RGB, 4), 2)
-        Dim B As String = Strings.Left(Strings.Right(RGB, 6), 2)
+        Dim R As String = Strings.Left(Strings.Right(RGB, 6), 2)
 
-        Return "$" & R & G & B
+        Return "$" & B & G & R
 
     End Function
 
@@ -156,17 +156,16 @@ Public Class FormMain
                 .Text = "#" & GetHexAligned(R) & GetHexAligned(G) & GetHexAligned(B)
                 BtnConvWebOnly.BackColor = Color.FromArgb(R, G, B)
 
-            ' A "#" code is read from the right, so R gets the blue pair and B the red pair, and
-            ' listing B,G,R restores red, green, blue order. Example: "#FF8000" gives R=0, G=128,
-            ' B=255 and "rgba(255,128,0,1.0)".
+            ' A "#" code is read from the right. Example: "#FF8000" gives R=255, G=128, B=0 and
+            ' "rgba(255,128,0,1.0)".
             ElseIf .Text.StartsWith("#") AndAlso .Text.Length = 7 Then
 
-                Dim R As Byte = Convert.ToByte(Strings.Right(.Text, 2), 16)
+                Dim B As Byte = Convert.ToByte(Strings.Right(.Text, 2), 16)
                 Dim G As Byte = Convert.ToByte(Strings.Left(Strings.Right(.Text, 4), 2), 16)
-                Dim B As Byte = Convert.ToByte(Strings.Left(Strings.Right(.Text, 6), 2), 16)
+                Dim R As Byte = Convert.ToByte(Strings.Left(Strings.Right(.Text, 6), 2), 16)
 
-                .Text = "rgba(" & B & "," & G & "," & R & ",1.0)"
-                BtnConvWebOnly.BackColor = Color.FromArgb(B, G, R)
+                .Text = "rgba(" & R & "," & G & "," & B & ",1.0)"
+                BtnConvWebOnly.BackColor = Color.FromArgb(R, G, B)
                 BtnConvWebOnly.Text = "Conversation Done"
             End If
         End With
